@@ -1,7 +1,7 @@
 ''' <summary>
 ''' A dialog whose buttons are chosen by ButtonsStyle; the clicked button sets the DialogResult.
 ''' </summary>
-Friend Class frmMessageBoxBasic
+Public Class frmMessageBoxBasic
 
     Enum Buttons
         OkayOnly
