@@ -4,7 +4,7 @@ Namespace IntelliLock
     ''' Support classes marked with this attribute
     ''' </summary>
     <AttributeUsage(AttributeTargets.Class Or AttributeTargets.Struct, AllowMultiple:=False, Inherited:=False)>
-    <Protection(Exclude:=True, ApplyToMembers:=True, StripAfterObfuscation:=True)>
+    <Reflection.Obfuscation(Exclude:=True, ApplyToMembers:=True, StripAfterObfuscation:=True)>
     Friend NotInheritable Class ClassStructMarkerAttribute
         Inherits Attribute
 

@@ -11,7 +11,7 @@ Partial Public Class UC_BatchMode
     ''' written: image list, ticked image, output folder, name, compression rate, then the size-mode
     ''' input. Flip is set on every click, and Rota is passed on as it stands.
     ''' </summary>
-    Private Sub btnResize_Click(sender As Object, e As EventArgs)
+    Private Sub btnResize_Click(sender As Object, e As EventArgs) Handles btnResize.Click
         If tlImages.Nodes.Count = 0 Then
             ' The text of a file beside the application is compared with a resource string to pick
             ' one of two message variants. Every message in this method repeats the read, so the
@@ -358,7 +358,34 @@ Partial Public Class UC_BatchMode
 
     End Sub
 
+    ''' <summary>
+    ''' Gives the prefix and suffix of the image at index its own part: each # in them becomes the
+    ''' image's number (index + 1); where neither holds a #, the suffix ends in _ and the number, so
+    ''' that the images of one batch never share a file name.
+    ''' </summary>
+    Private Sub ChangePrePost(ByRef prefix As String, ByRef suffix As String, ByVal index As Integer)
+        Dim number As String = CStr(index + 1)
+        If Not (prefix & suffix).Contains("#") Then suffix &= "_#"
+        prefix = prefix.Replace("#", number)
+        suffix = suffix.Replace("#", number)
+    End Sub
 
+    ''' <summary>
+    ''' Lists the image files of the folder typed in From, ticked, with their name and path.
+    ''' </summary>
+    Private Sub btnSearch_Click(sender As Object, e As EventArgs) Handles btnSearch.Click
+        If Not IO.Directory.Exists(txtFrom.Text.Trim) Then Exit Sub
+        Dim ext As String() = {".jpg", ".jpeg", ".png", ".gif", ".tif", ".tiff", ".bmp"}
+        tlImages.Nodes.Clear()
+        For Each file As String In IO.Directory.GetFiles(txtFrom.Text.Trim).OrderBy(Function(f) f)
+            If ext.Contains(IO.Path.GetExtension(file).ToLower) Then
+                Dim node As DevExpress.XtraTreeList.Nodes.TreeListNode = tlImages.AppendNode(Nothing, Nothing)
+                node.SetValue(clmSelectImage.FieldName, True)
+                node.SetValue(clmName.FieldName, IO.Path.GetFileName(file))
+                node.SetValue(clmFilePath.FieldName, file)
+            End If
+        Next
+    End Sub
 
 #End Region
 
