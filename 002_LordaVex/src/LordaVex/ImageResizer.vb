@@ -58,17 +58,13 @@ Namespace LordaVex
                         attributes.SetWrapMode(WrapMode.TileFlipXY)
                         g.InterpolationMode = InterpolationMode.HighQualityBicubic
                         g.PixelOffsetMode = PixelOffsetMode.HighQuality
-                        g.DrawImage(src, New Rectangle(0, 0, bmp.Width, bmp.Height), 0, 0, src.Width, src.Height, GraphicsUnit.Pixel, attributes)
+                        ' The image is drawn onto the corners that the flip gives: flip 1 swaps left and
+                        ' right, 2 top and bottom, 3 both.
+                        Dim x0 As Integer = If(flip = 1 OrElse flip = 3, bmp.Width, 0), y0 As Integer = If(flip = 2 OrElse flip = 3, bmp.Height, 0)
+                        Dim corners As Point() = {New Point(x0, y0), New Point(bmp.Width - x0, y0), New Point(x0, bmp.Height - y0)}
+                        g.DrawImage(src, corners, New Rectangle(0, 0, src.Width, src.Height), GraphicsUnit.Pixel, attributes)
                     End Using
 
-                    Select Case flip
-                        Case 1
-                            bmp.RotateFlip(RotateFlipType.RotateNoneFlipX)
-                        Case 2
-                            bmp.RotateFlip(RotateFlipType.RotateNoneFlipY)
-                        Case 3
-                            bmp.RotateFlip(RotateFlipType.RotateNoneFlipXY)
-                    End Select
                     If rota <> 0 Then bmp.RotateFlip(CType(((rota \ 90) Mod 4 + 4) Mod 4, RotateFlipType))
 
                     Dim ext As String = If(format.Trim = "", IO.Path.GetExtension(path), "." & format.Trim.ToLower)
