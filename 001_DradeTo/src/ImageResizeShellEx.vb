@@ -8,7 +8,7 @@ Imports System.Runtime.InteropServices
 <COMServerAssociation(AssociationType.AllFiles)>
 <COMServerAssociation(AssociationType.AllFilesAndFolders)>
 Public Class ImageResizeShellEx
-    Inherits sharpcontextmenu.SharpContextMenu
+    Inherits SharpContextMenu
 
     Private WithEvents _menu As New ContextMenuStrip
     Public _mainMenu As ToolStripMenuItem
@@ -245,7 +245,7 @@ Public Class ImageResizeShellEx
 
         With MyProcess
 
-            .StartInfo.FileName = My.Application.Info.DirectoryPath & "\" & "ImageResize.exe"
+            .StartInfo.FileName = IO.Path.Combine(My.Application.Info.DirectoryPath, "ImageResize.exe")
 
             .StartInfo.WorkingDirectory = My.Application.Info.DirectoryPath
             ' The "runas" verb asks for elevation. It only takes effect with UseShellExecute,
