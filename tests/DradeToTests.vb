@@ -67,8 +67,10 @@ Public Class DradeToTests
         Dim before As String = File.ReadAllText(lng)
         Dim shown As Form = Nothing
         Dim answerIt As EventHandler = Sub()
-                                           shown = Application.OpenForms.OfType(Of GARTALIN.Windows.Forms.frmMessageBoxBasic)().FirstOrDefault()
-                                           If shown IsNot Nothing Then CType(shown.Controls.Find(answer, True)(0), Button).PerformClick()
+                                           Dim open As Form = Application.OpenForms.OfType(Of GARTALIN.Windows.Forms.frmMessageBoxBasic)().FirstOrDefault()
+                                           If open Is Nothing OrElse shown IsNot Nothing Then Return
+                                           shown = open
+                                           CType(open.Controls.Find(answer, True)(0), Button).PerformClick()
                                        End Sub
         File.WriteAllText(lng, language)
         AddHandler Application.Idle, answerIt
