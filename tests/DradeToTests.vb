@@ -83,8 +83,15 @@ Public Class DradeToTests
         Return shown
     End Function
 
+    ''' <summary>The processes running ImageResize.exe (under Mono each is named after the runtime).</summary>
     Private Function ToolProcesses() As Process()
-        Return Process.GetProcesses().Where(Function(p) File.Exists("/proc/" & p.Id & "/cmdline") AndAlso File.ReadAllText("/proc/" & p.Id & "/cmdline").Contains("ImageResize.exe")).ToArray()
+        Return Process.GetProcesses().Where(Function(p)
+                                                Try
+                                                    Return File.ReadAllText("/proc/" & p.Id & "/cmdline").Contains("ImageResize.exe")
+                                                Catch ex As IOException
+                                                    Return False
+                                                End Try
+                                            End Function).ToArray()
     End Function
 
     <Fact>
