@@ -40,13 +40,32 @@ Public Class ImageResizeTests
         _batch.btnSearch.PerformClick()
     End Sub
 
-    ''' <summary>Runs the batch into the typed folder; it ends at its first hidden-string message.</summary>
+    ''' <summary>Clicks Resize and answers each message box it shows; returns their texts (Mono's
+    ''' message box is a form that keeps its text in msgbox_text).</summary>
+    Private Function ClickResize() As List(Of String)
+        Dim shown As New List(Of String)
+        Using answer As New Timer With {.Interval = 50}
+            AddHandler answer.Tick,
+                Sub()
+                    For Each box As Form In Application.OpenForms.OfType(Of Form)().Where(Function(f) f.GetType().Name = "MessageBoxForm" AndAlso f.Visible).ToList()
+                        shown.Add(CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box)))
+                        box.Close()
+                    Next
+                End Sub
+            answer.Start()
+            _batch.btnResize.PerformClick()
+        End Using
+        Return shown
+    End Function
+
+    ''' <summary>Runs the batch into the typed folder; it ends in its closing message, the second
+    ''' variant, as the language file holds "en".</summary>
     Private Sub Resize(mode As DevExpress.XtraEditors.CheckEdit, Optional format As String = "PNG")
         mode.Checked = True
         _batch.cbTo.Text = _to
         _batch.cbName.Text = "Image"
         _batch.cbFormat.Text = format
-        Assert.ThrowsAny(Of IOException)(Sub() _batch.btnResize.PerformClick())
+        Assert.Equal({ResourceStringLookup.GetString(22540)}, ClickResize())
     End Sub
 
     Private Function Output(name As String) As Bitmap
@@ -193,11 +212,12 @@ Public Class ImageResizeTests
     End Sub
 
     <Theory>
-    <InlineData("nothing ticked")>
-    <InlineData("blank name")>
-    <InlineData("zero percent")>
-    <InlineData("compress rate zero")>
-    Public Sub ChecksStopTheBatchBeforeAnyFile(fault As String)
+    <InlineData("nothing listed", 39920)>
+    <InlineData("nothing ticked", 40388)>
+    <InlineData("blank name", 32644)>
+    <InlineData("zero percent", 22398)>
+    <InlineData("compress rate zero", 22294)>
+    Public Sub ChecksStopTheBatchBeforeAnyFile(fault As String, message As Integer)
         MakeImage("a.png", 10, 10, ImageFormat.Png)
         Search()
         _batch.txtSizePercentage.Text = "50"
@@ -205,12 +225,13 @@ Public Class ImageResizeTests
         _batch.cbTo.Text = _to
         _batch.cbName.Text = "Image"
         Select Case fault
+            Case "nothing listed" : _batch.tlImages.Nodes.Clear()
             Case "nothing ticked" : _batch.tlImages.Nodes(0).SetValue(0, False)
             Case "blank name" : _batch.cbName.Text = "  "
             Case "zero percent" : _batch.txtSizePercentage.Text = "0"
             Case "compress rate zero" : _batch.chkCompress.Checked = True
         End Select
-        Assert.ThrowsAny(Of IOException)(Sub() _batch.btnResize.PerformClick())
+        Assert.Equal({ResourceStringLookup.GetString(message)}, ClickResize())
         Assert.Empty(If(Directory.Exists(_to), Directory.GetFiles(_to), {}))
     End Sub
 End Class
