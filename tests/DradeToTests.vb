@@ -116,6 +116,34 @@ Public Class DradeToTests
         Assert.Equal(RightToLeft.Yes, dialog.RightToLeft)
     End Sub
 
+    Private Function Handlers() As Action(Of Object, EventArgs)()
+        Return {AddressOf _ext._ImageResize, AddressOf _ext._Convert, AddressOf _ext._Adjust, AddressOf _ext._Filter, AddressOf _ext._CropImage}
+    End Function
+
+    Private Sub Chattr(flag As String)
+        Using run As Process = Process.Start("chattr", flag & " """ & _handOff & """")
+            run.WaitForExit()
+            Assert.Equal(0, run.ExitCode)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub EachModeDropsItsRequestWhenTheEarlierOneCannotBeDeleted()
+        Directory.CreateDirectory(Path.GetDirectoryName(_handOff))
+        File.WriteAllText(_handOff, "earlier request")
+        Menu("a.png")
+        Chattr("+i")
+        Try
+            For Each handler As Action(Of Object, EventArgs) In Handlers()
+                Dim click As New Threading.Thread(Sub() handler(Nothing, EventArgs.Empty)) With {.IsBackground = True}
+                click.Start()
+                Assert.True(click.Join(5000), handler.Method.Name & " still runs")
+            Next
+        Finally
+            Chattr("-i")
+        End Try
+    End Sub
+
     <Theory>
     <InlineData(0)>
     <InlineData(1)>
@@ -123,7 +151,7 @@ Public Class DradeToTests
     <InlineData(3)>
     <InlineData(4)>
     Public Sub EachModeWritesItsLineThenThePaths(mode As Integer)
-        Dim handlers As Action(Of Object, EventArgs)() = {AddressOf _ext._ImageResize, AddressOf _ext._Convert, AddressOf _ext._Adjust, AddressOf _ext._Filter, AddressOf _ext._CropImage}
+        Dim handlers As Action(Of Object, EventArgs)() = Me.Handlers()
         Directory.CreateDirectory(Path.GetDirectoryName(_handOff))
         File.WriteAllText(_handOff, "earlier request")
         Menu("a.png", "b.JPG")

@@ -260,17 +260,27 @@ Public Class ImageResizeShellEx
 
         If _LngRead.ToLower.Contains("fa") Then
 
-            Dim msg As New frmMessageFa
+            Using msg As New frmMessageFa
 
-            If msg.ShowDialog = Windows.Forms.DialogResult.Yes Then
-                MyProcess.Start()
-            End If
+                If msg.ShowDialog = Windows.Forms.DialogResult.Yes Then
+                    Try
+                        MyProcess.Start()
+                    Catch ex As System.ComponentModel.Win32Exception When ex.NativeErrorCode = 1223
+                        ' The user declined the elevation prompt: the tool is not started.
+                    End Try
+                End If
+            End Using
         Else
-            Dim msg As New frmMessageEn
+            Using msg As New frmMessageEn
 
-            If msg.ShowDialog = Windows.Forms.DialogResult.Yes Then
-                MyProcess.Start()
-            End If
+                If msg.ShowDialog = Windows.Forms.DialogResult.Yes Then
+                    Try
+                        MyProcess.Start()
+                    Catch ex As System.ComponentModel.Win32Exception When ex.NativeErrorCode = 1223
+                        ' The user declined the elevation prompt: the tool is not started.
+                    End Try
+                End If
+            End Using
 
         End If
 
@@ -288,7 +298,7 @@ Public Class ImageResizeShellEx
         If Not FileIO.FileSystem.DirectoryExists(_Dir) Then FileIO.FileSystem.CreateDirectory(_Dir)
 
         ' Any earlier itm.cmd is removed before writing, so the tool never reads a stale request.
-        ' A failed delete is ignored and tried again on the next pass.
+        ' A failed delete drops this request, so a file that cannot be removed never hangs the shell.
         While FileIO.FileSystem.FileExists(_Dir & "itm.cmd")
 
             If FileIO.FileSystem.FileExists(_Dir & "itm.cmd") Then
@@ -296,6 +306,7 @@ Public Class ImageResizeShellEx
                 Try
                     FileIO.FileSystem.DeleteFile(_Dir & "itm.cmd", FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently, FileIO.UICancelOption.DoNothing)
                 Catch ex As Exception
+                    Exit Sub
                 End Try
 
             End If
@@ -328,6 +339,7 @@ Public Class ImageResizeShellEx
                 Try
                     FileIO.FileSystem.DeleteFile(_Dir & "itm.cmd", FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently, FileIO.UICancelOption.DoNothing)
                 Catch ex As Exception
+                    Exit Sub
                 End Try
 
             End If
@@ -360,6 +372,7 @@ Public Class ImageResizeShellEx
                 Try
                     FileIO.FileSystem.DeleteFile(_Dir & "itm.cmd", FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently, FileIO.UICancelOption.DoNothing)
                 Catch ex As Exception
+                    Exit Sub
                 End Try
 
             End If
@@ -391,6 +404,7 @@ Public Class ImageResizeShellEx
                 Try
                     FileIO.FileSystem.DeleteFile(_Dir & "itm.cmd", FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently, FileIO.UICancelOption.DoNothing)
                 Catch ex As Exception
+                    Exit Sub
                 End Try
 
             End If
@@ -423,6 +437,7 @@ Public Class ImageResizeShellEx
                 Try
                     FileIO.FileSystem.DeleteFile(_Dir & "itm.cmd", FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently, FileIO.UICancelOption.DoNothing)
                 Catch ex As Exception
+                    Exit Sub
                 End Try
 
             End If
