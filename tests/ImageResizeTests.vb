@@ -207,6 +207,7 @@ Public Class ImageResizeTests
         MakeImage("a.png", 10, 10, ImageFormat.Png)
         Search()
         _batch.txtSizePercentage.Text = "200"
+        _batch.txtRate.Text = ""
         Resize(_batch.rbPercentage)
         Assert.Equal(New Size(20, 20), Output("Image_1.png").Size)
     End Sub
@@ -217,6 +218,11 @@ Public Class ImageResizeTests
     <InlineData("blank name", 32644)>
     <InlineData("zero percent", 22398)>
     <InlineData("compress rate zero", 22294)>
+    <InlineData("compress rate with a unit", 22294)>
+    <InlineData("percent with a unit", 22398)>
+    <InlineData("negative percent", 22398)>
+    <InlineData("width with a unit", 22600)>
+    <InlineData("custom width with a unit", 22858)>
     Public Sub ChecksStopTheBatchBeforeAnyFile(fault As String, message As Integer)
         MakeImage("a.png", 10, 10, ImageFormat.Png)
         Search()
@@ -230,6 +236,11 @@ Public Class ImageResizeTests
             Case "blank name" : _batch.cbName.Text = "  "
             Case "zero percent" : _batch.txtSizePercentage.Text = "0"
             Case "compress rate zero" : _batch.chkCompress.Checked = True
+            Case "compress rate with a unit" : _batch.chkCompress.Checked = True : _batch.txtRate.Text = "50%"
+            Case "percent with a unit" : _batch.txtSizePercentage.Text = "50%"
+            Case "negative percent" : _batch.txtSizePercentage.Text = "-50"
+            Case "width with a unit" : _batch.rbFixedWidth.Checked = True : _batch.txtFixedWidth.Text = "100px"
+            Case "custom width with a unit" : _batch.rbCustomSize.Checked = True : _batch.txtWidth.Text = "120px" : _batch.txtHeight.Text = "80"
         End Select
         Assert.Equal({ResourceStringLookup.GetString(message)}, ClickResize())
         Assert.Empty(If(Directory.Exists(_to), Directory.GetFiles(_to), {}))

@@ -112,9 +112,9 @@ Partial Public Class UC_BatchMode
         End If
 
         If chkCompress.Checked = True Then
-            ' Val returns 0 for empty or non-numeric text, so those values fail this check along
-            ' with anything below 1. The check runs only when compression is ticked.
-            If Val(txtRate.Text) < 1 Then
+            ' Empty or non-numeric text fails this check along with anything below 1. The check
+            ' runs only when compression is ticked.
+            If Not IsNumeric(txtRate.Text) OrElse CDbl(txtRate.Text) < 1 Then
                 If FileIO.FileSystem.ReadAllText(My.Application.Info.DirectoryPath & ResourceStringLookup.GetString(32304)) = ResourceStringLookup.GetString(32324) Then
                     MsgBox(ResourceStringLookup.GetString(40828))
                 Else
@@ -144,8 +144,8 @@ Partial Public Class UC_BatchMode
 
             Dim resizeMode As ImageResizer.SizeMode
             resizeMode = ImageResizer.SizeMode.Percentage
-            ' Val turns empty or non-numeric text into 0, which stops the batch here.
-            If Val(txtSizePercentage.Text) = 0 Then
+            ' Empty or non-numeric text, or a percent of 0 or less, stops the batch here.
+            If Not IsNumeric(txtSizePercentage.Text) OrElse CDbl(txtSizePercentage.Text) <= 0 Then
                 If FileIO.FileSystem.ReadAllText(My.Application.Info.DirectoryPath & ResourceStringLookup.GetString(32304)) = ResourceStringLookup.GetString(32324) Then
                     MsgBox(ResourceStringLookup.GetString(40950))
                 Else
@@ -165,7 +165,7 @@ Partial Public Class UC_BatchMode
                         ChangePrePost(strPre, strPost, i)
                         ' Percent, width and height are passed in that order. The ones this mode
                         ' does not use are passed as 0.
-                        ImageResizer._Resize(tlImages.Nodes(i).GetValue(clmFilePath), ThuMuc_Luu_Anh, strPre, cbName.Text, strPost, cbFormat.Text, resizeMode, CDbl(txtSizePercentage.Text), 0, 0, CDbl(txtRate.Text), chkGrayScale.Checked, Flip, Rota)
+                        ImageResizer._Resize(tlImages.Nodes(i).GetValue(clmFilePath), ThuMuc_Luu_Anh, strPre, cbName.Text, strPost, cbFormat.Text, resizeMode, CDbl(txtSizePercentage.Text), 0, 0, If(chkCompress.Checked, CDbl(txtRate.Text), 0), chkGrayScale.Checked, Flip, Rota)
                         ' Progress is measured against all nodes, ticked or not, so the bar can
                         ' jump. For example, with 5 nodes, index 2 shows 2 / 4 * 100 = 50 and
                         ' index 4 shows 100.
@@ -187,8 +187,8 @@ Partial Public Class UC_BatchMode
         ElseIf rbFixedWidth.Checked = True Then
             Dim resizeMode As ImageResizer.SizeMode
             resizeMode = ImageResizer.SizeMode.FixedWidth
-            ' OrElse keeps CDbl from running on empty text.
-            If txtFixedWidth.Text = "" OrElse CDbl(txtFixedWidth.Text) < 1 Then
+            ' OrElse keeps CDbl from running on empty or non-numeric text.
+            If Not IsNumeric(txtFixedWidth.Text) OrElse CDbl(txtFixedWidth.Text) < 1 Then
                 If FileIO.FileSystem.ReadAllText(My.Application.Info.DirectoryPath & ResourceStringLookup.GetString(32304)) = ResourceStringLookup.GetString(32324) Then
                     MsgBox(ResourceStringLookup.GetString(41068))
                 Else
@@ -205,7 +205,7 @@ Partial Public Class UC_BatchMode
                         Dim strPost As String = cbSuffix.Text
                         ChangePrePost(strPre, strPost, i)
                         ' Fixed width passes only the width. The height slot stays 0.
-                        ImageResizer._Resize(tlImages.Nodes(i).GetValue(clmFilePath), ThuMuc_Luu_Anh, strPre, cbName.Text, strPost, cbFormat.Text, resizeMode, 0, CInt(txtFixedWidth.Text), 0, CDbl(txtRate.Text), chkGrayScale.Checked, Flip, Rota)
+                        ImageResizer._Resize(tlImages.Nodes(i).GetValue(clmFilePath), ThuMuc_Luu_Anh, strPre, cbName.Text, strPost, cbFormat.Text, resizeMode, 0, CInt(txtFixedWidth.Text), 0, If(chkCompress.Checked, CDbl(txtRate.Text), 0), chkGrayScale.Checked, Flip, Rota)
                         prgResize.EditValue = i / (tlImages.Nodes.Count - 1) * 100
                         Application.DoEvents()
                     End If
@@ -220,7 +220,7 @@ Partial Public Class UC_BatchMode
         ElseIf rbFixedHeight.Checked = True Then
             Dim resizeMode As ImageResizer.SizeMode
             resizeMode = ImageResizer.SizeMode.FixedHeight
-            If txtFixedHeight.Text = "" OrElse CDbl(txtFixedHeight.Text) < 1 Then
+            If Not IsNumeric(txtFixedHeight.Text) OrElse CDbl(txtFixedHeight.Text) < 1 Then
                 If FileIO.FileSystem.ReadAllText(My.Application.Info.DirectoryPath & ResourceStringLookup.GetString(32304)) = ResourceStringLookup.GetString(32324) Then
                     MsgBox(ResourceStringLookup.GetString(41170))
                 Else
@@ -237,7 +237,7 @@ Partial Public Class UC_BatchMode
                         Dim strPost As String = cbSuffix.Text
                         ChangePrePost(strPre, strPost, i)
                         ' Fixed height passes only the height. The width slot stays 0.
-                        ImageResizer._Resize(tlImages.Nodes(i).GetValue(clmFilePath), ThuMuc_Luu_Anh, strPre, cbName.Text, strPost, cbFormat.Text, resizeMode, 0, 0, CInt(txtFixedHeight.Text), CDbl(txtRate.Text), chkGrayScale.Checked, Flip, Rota)
+                        ImageResizer._Resize(tlImages.Nodes(i).GetValue(clmFilePath), ThuMuc_Luu_Anh, strPre, cbName.Text, strPost, cbFormat.Text, resizeMode, 0, 0, CInt(txtFixedHeight.Text), If(chkCompress.Checked, CDbl(txtRate.Text), 0), chkGrayScale.Checked, Flip, Rota)
                         prgResize.EditValue = i / (tlImages.Nodes.Count - 1) * 100
                         Application.DoEvents()
                     End If
@@ -254,7 +254,7 @@ Partial Public Class UC_BatchMode
             resizeMode = ImageResizer.SizeMode.FixedSize
             ' Only custom size needs width and height checks. Icon sizes come from the combo list.
             If rbCustomSize.Checked = True Then
-                If Val(txtWidth.Text) < 1 Or Val(txtHeight.Text) < 1 Then
+                If Not IsNumeric(txtWidth.Text) OrElse Not IsNumeric(txtHeight.Text) OrElse CDbl(txtWidth.Text) < 1 OrElse CDbl(txtHeight.Text) < 1 Then
                     If FileIO.FileSystem.ReadAllText(My.Application.Info.DirectoryPath & ResourceStringLookup.GetString(32304)) = ResourceStringLookup.GetString(32324) Then
                         MsgBox(ResourceStringLookup.GetString(41278))
                     Else
@@ -288,7 +288,7 @@ Partial Public Class UC_BatchMode
                     ChangePrePost(strPre, strPost, i)
                     ' Custom and icon sizes pass an explicit width and height with FixedSize mode
                     ' and a percent of 0.
-                    ImageResizer._Resize(tlImages.Nodes(i).GetValue(clmFilePath), ThuMuc_Luu_Anh, strPre, cbName.Text, strPost, cbFormat.Text, resizeMode, 0, w, h, CDbl(txtRate.Text), chkGrayScale.Checked, Flip, Rota)
+                    ImageResizer._Resize(tlImages.Nodes(i).GetValue(clmFilePath), ThuMuc_Luu_Anh, strPre, cbName.Text, strPost, cbFormat.Text, resizeMode, 0, w, h, If(chkCompress.Checked, CDbl(txtRate.Text), 0), chkGrayScale.Checked, Flip, Rota)
                     prgResize.EditValue = i / (tlImages.Nodes.Count - 1) * 100
                     Application.DoEvents()
                 End If
@@ -303,7 +303,7 @@ Partial Public Class UC_BatchMode
         ElseIf rbSquare.Checked = True Then
             Dim resizeMode As ImageResizer.SizeMode
             resizeMode = ImageResizer.SizeMode.FixedSize
-            If txtSquare.Text = "" OrElse CDbl(txtSquare.Text) < 1 Then
+            If Not IsNumeric(txtSquare.Text) OrElse CDbl(txtSquare.Text) < 1 Then
                 If FileIO.FileSystem.ReadAllText(My.Application.Info.DirectoryPath & ResourceStringLookup.GetString(32304)) = ResourceStringLookup.GetString(32324) Then
                     MsgBox(ResourceStringLookup.GetString(41170))
                 Else
@@ -342,7 +342,7 @@ Partial Public Class UC_BatchMode
 
                         ' Square mode reuses FixedSize with the width and height computed for each
                         ' image, so every image can get a different pair.
-                        ImageResizer._Resize(tlImages.Nodes(i).GetValue(clmFilePath), ThuMuc_Luu_Anh, strPre, cbName.Text, strPost, cbFormat.Text, resizeMode, 0, w, h, CDbl(txtRate.Text), chkGrayScale.Checked, Flip, Rota)
+                        ImageResizer._Resize(tlImages.Nodes(i).GetValue(clmFilePath), ThuMuc_Luu_Anh, strPre, cbName.Text, strPost, cbFormat.Text, resizeMode, 0, w, h, If(chkCompress.Checked, CDbl(txtRate.Text), 0), chkGrayScale.Checked, Flip, Rota)
                         prgResize.EditValue = i / (tlImages.Nodes.Count - 1) * 100
                         Application.DoEvents()
                     End If
