@@ -67,23 +67,27 @@ Public Class TableLayoutControl
                 ' the last entry's fill and text end up on top. Text always uses the panel's Font
                 ' and ForeColor.
                 If e.Column = _CellsColor.Item(i).Column And e.Row = _CellsColor.Item(i).Row Then
-                    e.Graphics.FillRectangle(New Drawing.SolidBrush(_CellsColor.Item(i).Color), e.CellBounds)
+                    Using fill As New Drawing.SolidBrush(_CellsColor.Item(i).Color)
+                        e.Graphics.FillRectangle(fill, e.CellBounds)
+                    End Using
                     e.Graphics.TextRenderingHint = Drawing.Text.TextRenderingHint.ClearTypeGridFit
                     ' Only this branch sets right-to-left reading direction and digit
                     ' substitution; left-to-right cells get plain alignment only.
                     If RightToLeft = System.Windows.Forms.RightToLeft.Yes Then
-                        Dim str As New Drawing.StringFormat()
+                        Using str As New Drawing.StringFormat(), textBrush As New Drawing.SolidBrush(ForeColor)
 
-                        str.FormatFlags = Drawing.StringFormatFlags.DirectionRightToLeft
-                        str.Alignment = _CellsColor.Item(i).HorizontalAlighnment
-                        str.LineAlignment = _CellsColor.Item(i).VerticalAlighnment
-                        str.SetDigitSubstitution(&H428, Drawing.StringDigitSubstitute.National)
-                        e.Graphics.DrawString(_CellsColor.Item(i).CellText, Font, New Drawing.SolidBrush(ForeColor), e.CellBounds, str)
+                            str.FormatFlags = Drawing.StringFormatFlags.DirectionRightToLeft
+                            str.Alignment = _CellsColor.Item(i).HorizontalAlighnment
+                            str.LineAlignment = _CellsColor.Item(i).VerticalAlighnment
+                            str.SetDigitSubstitution(&H428, Drawing.StringDigitSubstitute.National)
+                            e.Graphics.DrawString(_CellsColor.Item(i).CellText, Font, textBrush, e.CellBounds, str)
+                        End Using
                     Else
-                        Dim str2 As New Drawing.StringFormat()
-                        str2.Alignment = _CellsColor.Item(i).HorizontalAlighnment
-                        str2.LineAlignment = _CellsColor.Item(i).VerticalAlighnment
-                        e.Graphics.DrawString(_CellsColor.Item(i).CellText, Font, New Drawing.SolidBrush(ForeColor), e.CellBounds, str2)
+                        Using str2 As New Drawing.StringFormat(), textBrush As New Drawing.SolidBrush(ForeColor)
+                            str2.Alignment = _CellsColor.Item(i).HorizontalAlighnment
+                            str2.LineAlignment = _CellsColor.Item(i).VerticalAlighnment
+                            e.Graphics.DrawString(_CellsColor.Item(i).CellText, Font, textBrush, e.CellBounds, str2)
+                        End Using
                     End If
 
                 End If
@@ -111,8 +115,11 @@ Public Class TableLayoutControl
             Else
                 ' With the border off, the outline is drawn in BackColor, which paints over a
                 ' border left from an earlier paint.
-                e.Graphics.DrawRectangle(New Pen(BackColor), New Rectangle(X, Y, W, H))
+                Using backPen As New Pen(BackColor)
+                    e.Graphics.DrawRectangle(backPen, New Rectangle(X, Y, W, H))
+                End Using
             End If
+            pn.Dispose()
 
         Catch ex As Exception
 

@@ -320,13 +320,16 @@ Public Class TextBoxControl
             ' Any failure in the drawing below moves on to the next statement.
             On Error Resume Next
             e.Graphics.SmoothingMode = Drawing2D.SmoothingMode.HighSpeed
-            e.Graphics.FillRectangle(New SolidBrush(Me.BackColor), ta)
+            Dim backBrush As New SolidBrush(Me.BackColor)
+            e.Graphics.FillRectangle(backBrush, ta)
             ' The fill above is drawn untranslated. The text lands at (2+L, 1+T).
             e.Graphics.TranslateTransform(L, T)
             e.Graphics.DrawString(Hint, _HintFont, hintBrush, ta, sf)
 
             hintBrush.Dispose()
             hintBrush = Nothing
+            backBrush.Dispose()
+            sf.Dispose()
         End If
 
     End Sub
@@ -410,14 +413,14 @@ Public Class TextBoxControl
         ' A limit of 0 or less disables the check. Example: limit 5 and 6 characters sets the
         ' error.
         If Text.Length > _CheckLengthLimit And _CheckLength And _CheckLengthLimit > 0 Then
-            CustomError = True
-            ' Assigned after CustomError, so ErrorState handlers still see the previous text. The
-            ' else branch clears ErrorText on each change, replacing any text set from outside.
+            ' Assigned before CustomError, so ErrorState handlers see the new text. The else
+            ' branch clears ErrorText on each change, replacing any text set from outside.
             _ErrorText = "Entered value length is larger than " & _CheckLengthLimit & " character"
+            CustomError = True
             ShowCustomError()
         Else
-            CustomError = False
             _ErrorText = ""
+            CustomError = False
             ShowCustomError()
         End If
 
