@@ -223,6 +223,7 @@ Public Class ImageResizeTests
     <InlineData("negative percent", 22398)>
     <InlineData("width with a unit", 22600)>
     <InlineData("custom width with a unit", 22858)>
+    <InlineData("icon size not picked", 22858)>
     Public Sub ChecksStopTheBatchBeforeAnyFile(fault As String, message As Integer)
         MakeImage("a.png", 10, 10, ImageFormat.Png)
         Search()
@@ -241,6 +242,7 @@ Public Class ImageResizeTests
             Case "negative percent" : _batch.txtSizePercentage.Text = "-50"
             Case "width with a unit" : _batch.rbFixedWidth.Checked = True : _batch.txtFixedWidth.Text = "100px"
             Case "custom width with a unit" : _batch.rbCustomSize.Checked = True : _batch.txtWidth.Text = "120px" : _batch.txtHeight.Text = "80"
+            Case "icon size not picked" : _batch.rbIconSize.Checked = True
         End Select
         Assert.Equal({ResourceStringLookup.GetString(message)}, ClickResize())
         Assert.Empty(If(Directory.Exists(_to), Directory.GetFiles(_to), {}))

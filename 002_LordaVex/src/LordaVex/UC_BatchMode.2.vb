@@ -252,7 +252,8 @@ Partial Public Class UC_BatchMode
         ElseIf rbCustomSize.Checked = True Or rbIconSize.Checked = True Then
             Dim resizeMode As ImageResizer.SizeMode
             resizeMode = ImageResizer.SizeMode.FixedSize
-            ' Only custom size needs width and height checks. Icon sizes come from the combo list.
+            ' Custom size checks its width and height. Icon sizes come from the combo list, so an
+            ' icon size only has to be picked; none picked stops the batch with the same message.
             If rbCustomSize.Checked = True Then
                 If Not IsNumeric(txtWidth.Text) OrElse Not IsNumeric(txtHeight.Text) OrElse CDbl(txtWidth.Text) < 1 OrElse CDbl(txtHeight.Text) < 1 Then
                     If FileIO.FileSystem.ReadAllText(My.Application.Info.DirectoryPath & ResourceStringLookup.GetString(32304)) = ResourceStringLookup.GetString(32324) Then
@@ -263,6 +264,14 @@ Partial Public Class UC_BatchMode
 
                     Exit Sub
                 End If
+            ElseIf cbIconSize.Text = "" Then
+                If FileIO.FileSystem.ReadAllText(My.Application.Info.DirectoryPath & ResourceStringLookup.GetString(32304)) = ResourceStringLookup.GetString(32324) Then
+                    MsgBox(ResourceStringLookup.GetString(41278))
+                Else
+                    MsgBox(ResourceStringLookup.GetString(22858))
+                End If
+
+                Exit Sub
             End If
 
             Dim w As Integer = 0
