@@ -151,11 +151,10 @@ Public Class DradeToTests
     <InlineData(3)>
     <InlineData(4)>
     Public Sub EachModeWritesItsLineThenThePaths(mode As Integer)
-        Dim handlers As Action(Of Object, EventArgs)() = Me.Handlers()
         Directory.CreateDirectory(Path.GetDirectoryName(_handOff))
         File.WriteAllText(_handOff, "earlier request")
         Menu("a.png", "b.JPG")
-        handlers(mode)(Nothing, EventArgs.Empty)
+        Handlers()(mode)(Nothing, EventArgs.Empty)
         Assert.Equal({Security._O_Security.EncryptTextU(CStr(mode), Key), Path.Combine(_dir, "a.png"), Path.Combine(_dir, "b.JPG")}, File.ReadAllLines(_handOff))
         Assert.NotEqual(CStr(mode), Security._O_Security.EncryptTextU(CStr(mode), Key))
     End Sub
