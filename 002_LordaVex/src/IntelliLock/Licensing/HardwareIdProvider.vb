@@ -1,6 +1,6 @@
 Namespace IntelliLock.Licensing
 
-    <Protection(Exclude:=True, ApplyToMembers:=True, StripAfterObfuscation:=True)>
+    <Reflection.Obfuscation(Exclude:=True, ApplyToMembers:=True, StripAfterObfuscation:=True)>
     Friend Class HardwareIdProvider
         Public Shared Function GetHardwareID(a As Boolean, b As Boolean, e As Boolean, i As Boolean, o As Boolean, s As Boolean) As String
             ' Holding the shared lock keeps Initialize and BuildHardwareId from interleaving with
