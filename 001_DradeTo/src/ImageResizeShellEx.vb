@@ -66,10 +66,10 @@ Public Class ImageResizeShellEx
     Public Function IsImage(ByVal _Path) As Boolean
 
         Dim ext As String() = {".jpg", ".jpeg", ".png", ".gif", ".tif", ".tiff", ".bmp"}
-        Dim Fn As String = FileIO.FileSystem.GetFileInfo(_Path).Extension
+        Dim extension As String = FileIO.FileSystem.GetFileInfo(_Path).Extension
 
         ' FileInfo.Extension includes the leading dot, which is why the list entries carry it.
-        If ext.Contains(Fn.ToLower) Then
+        If ext.Contains(extension.ToLower) Then
 
             Return True
 
@@ -197,8 +197,6 @@ Public Class ImageResizeShellEx
             With _mainMenu
                 .Text = "TelvaLin Image Resize Basic"
                 .Image = My.Resources.ImageResize
-
-                Dim procs As Process() = Process.GetProcessesByName("ImageResize")
 
                 ' The menu depends on whether the tool is already running, under "ImageResize" or
                 ' "ImageResize.vshost". If it is not running, clicking the top item offers to
