@@ -96,9 +96,9 @@ Public Class TableLayoutControl
 
         Try
 
-            Dim X As Integer = IIf(e.CellBounds.X = 0, 0, e.CellBounds.X)
-            Dim Y As Integer = IIf(e.CellBounds.Y = 0, 0, e.CellBounds.Y)
-            Dim W As Integer = IIf(e.CellBounds.X = 0, e.CellBounds.Width, e.CellBounds.Width)
+            Dim X As Integer = e.CellBounds.X
+            Dim Y As Integer = e.CellBounds.Y
+            Dim W As Integer = e.CellBounds.Width
             Dim H As Integer = e.CellBounds.Height
             Dim pn As New Pen(_BorderColor)
             pn.DashStyle = _BorderType

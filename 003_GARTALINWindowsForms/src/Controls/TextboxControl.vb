@@ -353,9 +353,8 @@ Public Class TextBoxControl
             Dim keyChar As String = e.KeyChar
             Dim ok As Boolean = False
 
-            ' Backspace (code 8) always passes, so input can still be deleted in every filtered
-            ' mode.
-            If Not Asc(keyChar) = 8 Then
+            ' Backspace always passes, so input can still be deleted in every filtered mode.
+            If Not keyChar = vbBack Then
                 If InputMode = InputType.AsString Then 'As String
                     ' Allows a-z, A-Z and the Arabic-script range shown. Digits, spaces and
                     ' punctuation are rejected.
