@@ -1,6 +1,6 @@
 Imports DradeTo
 
-''' <summary>Jobs 1 to 4: the Explorer menu of ImageResizeShellEx as a host drives it.</summary>
+''' <summary>The Explorer menu of ImageResizeShellEx as a host drives it.</summary>
 Public Class DradeToTests
     Implements IDisposable
 

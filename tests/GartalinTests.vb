@@ -1,7 +1,7 @@
 Imports GARTALIN.Windows.Forms
 Imports GARTALIN.Windows.Forms.Controls
 
-''' <summary>Jobs 8, 9 and 10: the GARTALIN controls.</summary>
+''' <summary>The GARTALIN controls.</summary>
 Public Class GartalinTests
 
     Private Shared Function Pixels(control As Control) As Bitmap

@@ -3,7 +3,7 @@ Imports LordaVex
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
-''' <summary>Jobs 6 and 7: the batch screen as ImageResize.exe builds it lists and resizes images.</summary>
+''' <summary>The batch screen as ImageResize.exe builds it lists and resizes images.</summary>
 Public Class ImageResizeTests
     Implements IDisposable
 
