@@ -60,8 +60,8 @@ Public Class CButton
             gp.AddEllipse(r)
             Return gp
         End If
-        Dim ul As Integer = Math.Max(1, CInt(_Corners.UpperLeft) * 2), ur As Integer = Math.Max(1, CInt(_Corners.UpperRight) * 2)
-        Dim lr As Integer = Math.Max(1, CInt(_Corners.LowerRight) * 2), ll As Integer = Math.Max(1, CInt(_Corners.LowerLeft) * 2)
+        Dim ul As Integer = Math.Max(1, _Corners.UpperLeft * 2), ur As Integer = Math.Max(1, _Corners.UpperRight * 2)
+        Dim lr As Integer = Math.Max(1, _Corners.LowerRight * 2), ll As Integer = Math.Max(1, _Corners.LowerLeft * 2)
         gp.AddArc(r.X, r.Y, ul, ul, 180, 90)
         gp.AddArc(r.Right - ur, r.Y, ur, ur, 270, 90)
         gp.AddArc(r.Right - lr, r.Bottom - lr, lr, lr, 0, 90)
